@@ -1,0 +1,51 @@
+Partial Class Main_Frm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pic1_CleanDir As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic2_CleanDir As System.Windows.Forms.PictureBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Pic1_CleanDisk As System.Windows.Forms.PictureBox
+    Friend WithEvents Pic2_CleanDisk As System.Windows.Forms.PictureBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel8Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel8 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel7Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel7 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel6Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel6 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel5Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel5 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel4Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel4 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel3Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel3 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel2Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel2 As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel1Alt As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel1 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Serial_Lst As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+End Class

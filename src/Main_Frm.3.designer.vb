@@ -1,0 +1,54 @@
+Partial Class Main_Frm
+    Inherits System.Windows.Forms.Form
+
+  Friend WithEvents SizeLabel9 As System.Windows.Forms.Label
+  Friend WithEvents SizeLabel9Alt As System.Windows.Forms.Label
+  Friend WithEvents Label21 As System.Windows.Forms.Label
+  Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+  Friend WithEvents CheckBox11 As System.Windows.Forms.CheckBox
+  Friend WithEvents Label22 As System.Windows.Forms.Label
+  Friend WithEvents SizeLabel10 As System.Windows.Forms.Label
+  Friend WithEvents SizeLabel11 As System.Windows.Forms.Label
+  Friend WithEvents Label25 As System.Windows.Forms.Label
+  Friend WithEvents SizeLabel10Alt As System.Windows.Forms.Label
+  Friend WithEvents SizeLabel11Alt As System.Windows.Forms.Label
+  Friend WithEvents Panel_Btn As System.Windows.Forms.Panel
+  Friend WithEvents Panel_Selectrep As System.Windows.Forms.Panel
+  Friend WithEvents Cleaner_Btn As System.Windows.Forms.PictureBox
+  Friend WithEvents Option_Btn As System.Windows.Forms.PictureBox
+  Friend WithEvents Label24 As System.Windows.Forms.Label
+  Friend WithEvents Label23 As System.Windows.Forms.Label
+  Friend WithEvents Panel2 As System.Windows.Forms.Panel
+  Friend WithEvents ModAdminY_Mnu As System.Windows.Forms.PictureBox
+  Friend WithEvents Label26 As System.Windows.Forms.Label
+  Friend WithEvents Panel_Admin As System.Windows.Forms.Panel
+  Friend WithEvents AdminModY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsTaskY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsMonitorY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsAnalyseurY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsObservateurY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsTacheY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsInfosY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsRegY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsServicesY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsCmdY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents ToolsDevicesY_Mnu As System.Windows.Forms.Button
+  Friend WithEvents Label27 As System.Windows.Forms.Label
+  Friend WithEvents HelpY_Mnu As System.Windows.Forms.PictureBox
+  Friend WithEvents HelpY2_Mnu As System.Windows.Forms.PictureBox
+  Friend WithEvents Option2_Btn As System.Windows.Forms.PictureBox
+  Friend WithEvents ModAdminY2_Mnu As System.Windows.Forms.PictureBox
+  Friend WithEvents Cleaner2_Btn As System.Windows.Forms.PictureBox
+  Friend WithEvents Label8 As System.Windows.Forms.Label
+  Friend WithEvents Timeexec_Lbl As System.Windows.Forms.Label
+  Friend WithEvents Label10 As System.Windows.Forms.Label
+  Friend WithEvents Label20 As System.Windows.Forms.Label
+  Friend WithEvents Label6 As System.Windows.Forms.Label
+  Friend WithEvents NbrFileSuppress_Lbl As System.Windows.Forms.Label
+  Friend WithEvents Label7 As System.Windows.Forms.Label
+  Friend WithEvents Label1 As System.Windows.Forms.Label
+  Friend WithEvents NbrFileSuppNone_Lbl As System.Windows.Forms.Label
+  Friend WithEvents NbrDirSuppress_Lbl As System.Windows.Forms.Label
+  Friend WithEvents NbrDirSuppNone_Lbl As System.Windows.Forms.Label
+  Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Main_Frm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox3 As PictureBox
+    Friend WithEvents OSversion_Lbl As Label
+    Friend WithEvents OSplateform_Btn As Label
+    Friend WithEvents Processor_Lbl As Label
+    Friend WithEvents Ram_Lbl As Label
+    Friend WithEvents Processortype_Lbl As Label
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents NbreCtnsupress_Lbl As ToolStripStatusLabel
+    Friend WithEvents ProfilEdge_Lbl As Label
+    Friend WithEvents ProfilChrome_Lbl As Label
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label28 As Label
+    Private WithEvents FilesSuppress_Lst As ListBox
+    Private WithEvents DirectorySuppress_Lst As ListBox
+    Friend WithEvents Pic1_Analyser As PictureBox
+    Friend WithEvents Label30 As Label
+    Friend WithEvents Pic2_Analyser As PictureBox
+    Friend WithEvents SizeTotalSupress_Lbl As ToolStripStatusLabel
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Aucunsystem_Lbl As Label
+    Friend WithEvents Toutsystem_Lbl As Label
+    Friend WithEvents Aucuninternet_Lbl As Label
+    Friend WithEvents Toutinternet_Lbl As Label
+    Friend WithEvents Pic2_ChromeHistory As PictureBox
+    Friend WithEvents Pic1_EdgeHistory As PictureBox
+    Friend WithEvents Pic2_EdgeHistory As PictureBox
+    Friend WithEvents Pic1_ChromeHistory As PictureBox
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents SizeLabel13Alt As Label
+    Friend WithEvents SizeLabel13 As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents SizeLabel12Alt As Label
+    Friend WithEvents SizeLabel12 As Label
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents CheckBox12 As CheckBox
+    Friend WithEvents CheckBox13 As CheckBox
+    Friend WithEvents SizeLabel15Alt As Label
+    Friend WithEvents SizeLabel15 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents SizeLabel14Alt As Label
+    Friend WithEvents SizeLabel14 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents CheckBox15 As CheckBox
+    Friend WithEvents CheckBox14 As CheckBox
+    Friend WithEvents Panel_Help As Panel
+    Friend WithEvents KeySoftSend_Txt As TextBox
+    Friend WithEvents AboutY_Mnu As Button
+End Class
