@@ -1438,7 +1438,7 @@ Partial Class Main_Frm
         Me.SizeLabel15Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel15Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel15Alt.Location = New System.Drawing.Point(132, 235)
-        Me.SizeLabel15Alt.Name = "S_15a_Lbl"
+        Me.SizeLabel15Alt.Name = "SizeLabel15Alt"
         Me.SizeLabel15Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel15Alt.TabIndex = 79
         '
@@ -1448,7 +1448,7 @@ Partial Class Main_Frm
         Me.SizeLabel15.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel15.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel15.Location = New System.Drawing.Point(20, 233)
-        Me.SizeLabel15.Name = "S_15_Lbl"
+        Me.SizeLabel15.Name = "SizeLabel15"
         Me.SizeLabel15.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel15.TabIndex = 78
         Me.SizeLabel15.Text = "0"
@@ -1470,7 +1470,7 @@ Partial Class Main_Frm
         Me.SizeLabel14Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel14Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel14Alt.Location = New System.Drawing.Point(132, 194)
-        Me.SizeLabel14Alt.Name = "S_14a_Lbl"
+        Me.SizeLabel14Alt.Name = "SizeLabel14Alt"
         Me.SizeLabel14Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel14Alt.TabIndex = 76
         '
@@ -1480,7 +1480,7 @@ Partial Class Main_Frm
         Me.SizeLabel14.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel14.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel14.Location = New System.Drawing.Point(20, 192)
-        Me.SizeLabel14.Name = "S_14_Lbl"
+        Me.SizeLabel14.Name = "SizeLabel14"
         Me.SizeLabel14.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel14.TabIndex = 75
         Me.SizeLabel14.Text = "0"
@@ -1510,7 +1510,7 @@ Partial Class Main_Frm
         Me.SizeLabel13Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel13Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel13Alt.Location = New System.Drawing.Point(132, 614)
-        Me.SizeLabel13Alt.Name = "S_13a_Lbl"
+        Me.SizeLabel13Alt.Name = "SizeLabel13Alt"
         Me.SizeLabel13Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel13Alt.TabIndex = 69
         '
@@ -1520,7 +1520,7 @@ Partial Class Main_Frm
         Me.SizeLabel13.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel13.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel13.Location = New System.Drawing.Point(20, 612)
-        Me.SizeLabel13.Name = "S_13_Lbl"
+        Me.SizeLabel13.Name = "SizeLabel13"
         Me.SizeLabel13.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel13.TabIndex = 68
         Me.SizeLabel13.Text = "0"
@@ -1542,7 +1542,7 @@ Partial Class Main_Frm
         Me.SizeLabel12Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel12Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel12Alt.Location = New System.Drawing.Point(132, 572)
-        Me.SizeLabel12Alt.Name = "S_12a_Lbl"
+        Me.SizeLabel12Alt.Name = "SizeLabel12Alt"
         Me.SizeLabel12Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel12Alt.TabIndex = 66
         '
@@ -1552,7 +1552,7 @@ Partial Class Main_Frm
         Me.SizeLabel12.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel12.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel12.Location = New System.Drawing.Point(20, 570)
-        Me.SizeLabel12.Name = "S_12_Lbl"
+        Me.SizeLabel12.Name = "SizeLabel12"
         Me.SizeLabel12.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel12.TabIndex = 65
         Me.SizeLabel12.Text = "0"
@@ -1574,7 +1574,7 @@ Partial Class Main_Frm
         Me.SizeLabel10Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel10Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel10Alt.Location = New System.Drawing.Point(132, 401)
-        Me.SizeLabel10Alt.Name = "S_10a_Lbl"
+        Me.SizeLabel10Alt.Name = "SizeLabel10Alt"
         Me.SizeLabel10Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel10Alt.TabIndex = 62
         '
@@ -1584,7 +1584,7 @@ Partial Class Main_Frm
         Me.SizeLabel11Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel11Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel11Alt.Location = New System.Drawing.Point(132, 358)
-        Me.SizeLabel11Alt.Name = "S_11a_Lbl"
+        Me.SizeLabel11Alt.Name = "SizeLabel11Alt"
         Me.SizeLabel11Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel11Alt.TabIndex = 61
         '
@@ -1605,7 +1605,7 @@ Partial Class Main_Frm
         Me.SizeLabel10.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel10.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel10.Location = New System.Drawing.Point(20, 401)
-        Me.SizeLabel10.Name = "S_10_Lbl"
+        Me.SizeLabel10.Name = "SizeLabel10"
         Me.SizeLabel10.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel10.TabIndex = 59
         Me.SizeLabel10.Text = "0"
@@ -1616,7 +1616,7 @@ Partial Class Main_Frm
         Me.SizeLabel11.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel11.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel11.Location = New System.Drawing.Point(20, 358)
-        Me.SizeLabel11.Name = "S_11_Lbl"
+        Me.SizeLabel11.Name = "SizeLabel11"
         Me.SizeLabel11.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel11.TabIndex = 58
         Me.SizeLabel11.Text = "0"
@@ -1649,7 +1649,7 @@ Partial Class Main_Frm
         Me.SizeLabel9Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel9Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel9Alt.Location = New System.Drawing.Point(132, 315)
-        Me.SizeLabel9Alt.Name = "S_9a_Lbl"
+        Me.SizeLabel9Alt.Name = "SizeLabel9Alt"
         Me.SizeLabel9Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel9Alt.TabIndex = 55
         '
@@ -1659,7 +1659,7 @@ Partial Class Main_Frm
         Me.SizeLabel9.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel9.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel9.Location = New System.Drawing.Point(20, 317)
-        Me.SizeLabel9.Name = "S_9_Lbl"
+        Me.SizeLabel9.Name = "SizeLabel9"
         Me.SizeLabel9.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel9.TabIndex = 54
         Me.SizeLabel9.Text = "0"
@@ -1670,7 +1670,7 @@ Partial Class Main_Frm
         Me.SizeLabel8Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel8Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel8Alt.Location = New System.Drawing.Point(132, 530)
-        Me.SizeLabel8Alt.Name = "S_8a_Lbl"
+        Me.SizeLabel8Alt.Name = "SizeLabel8Alt"
         Me.SizeLabel8Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel8Alt.TabIndex = 53
         '
@@ -1680,7 +1680,7 @@ Partial Class Main_Frm
         Me.SizeLabel8.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel8.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel8.Location = New System.Drawing.Point(20, 528)
-        Me.SizeLabel8.Name = "S_8_Lbl"
+        Me.SizeLabel8.Name = "SizeLabel8"
         Me.SizeLabel8.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel8.TabIndex = 52
         Me.SizeLabel8.Text = "0"
@@ -1691,7 +1691,7 @@ Partial Class Main_Frm
         Me.SizeLabel7Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel7Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel7Alt.Location = New System.Drawing.Point(132, 487)
-        Me.SizeLabel7Alt.Name = "S_7a_Lbl"
+        Me.SizeLabel7Alt.Name = "SizeLabel7Alt"
         Me.SizeLabel7Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel7Alt.TabIndex = 51
         '
@@ -1701,7 +1701,7 @@ Partial Class Main_Frm
         Me.SizeLabel7.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel7.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel7.Location = New System.Drawing.Point(20, 486)
-        Me.SizeLabel7.Name = "S_7_Lbl"
+        Me.SizeLabel7.Name = "SizeLabel7"
         Me.SizeLabel7.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel7.TabIndex = 50
         Me.SizeLabel7.Text = "0"
@@ -1712,7 +1712,7 @@ Partial Class Main_Frm
         Me.SizeLabel6Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel6Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel6Alt.Location = New System.Drawing.Point(132, 443)
-        Me.SizeLabel6Alt.Name = "S_6a_Lbl"
+        Me.SizeLabel6Alt.Name = "SizeLabel6Alt"
         Me.SizeLabel6Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel6Alt.TabIndex = 49
         '
@@ -1722,7 +1722,7 @@ Partial Class Main_Frm
         Me.SizeLabel6.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel6.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel6.Location = New System.Drawing.Point(20, 444)
-        Me.SizeLabel6.Name = "S_6_Lbl"
+        Me.SizeLabel6.Name = "SizeLabel6"
         Me.SizeLabel6.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel6.TabIndex = 48
         Me.SizeLabel6.Text = "0"
@@ -1733,7 +1733,7 @@ Partial Class Main_Frm
         Me.SizeLabel5Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel5Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel5Alt.Location = New System.Drawing.Point(132, 274)
-        Me.SizeLabel5Alt.Name = "S_5a_Lbl"
+        Me.SizeLabel5Alt.Name = "SizeLabel5Alt"
         Me.SizeLabel5Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel5Alt.TabIndex = 47
         '
@@ -1743,7 +1743,7 @@ Partial Class Main_Frm
         Me.SizeLabel5.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel5.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel5.Location = New System.Drawing.Point(20, 274)
-        Me.SizeLabel5.Name = "S_5_Lbl"
+        Me.SizeLabel5.Name = "SizeLabel5"
         Me.SizeLabel5.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel5.TabIndex = 46
         Me.SizeLabel5.Text = "0"
@@ -1754,7 +1754,7 @@ Partial Class Main_Frm
         Me.SizeLabel4Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel4Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel4Alt.Location = New System.Drawing.Point(132, 151)
-        Me.SizeLabel4Alt.Name = "S_4a_Lbl"
+        Me.SizeLabel4Alt.Name = "SizeLabel4Alt"
         Me.SizeLabel4Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel4Alt.TabIndex = 45
         '
@@ -1764,7 +1764,7 @@ Partial Class Main_Frm
         Me.SizeLabel4.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel4.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel4.Location = New System.Drawing.Point(20, 151)
-        Me.SizeLabel4.Name = "S_4_Lbl"
+        Me.SizeLabel4.Name = "SizeLabel4"
         Me.SizeLabel4.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel4.TabIndex = 44
         Me.SizeLabel4.Text = "0"
@@ -1775,7 +1775,7 @@ Partial Class Main_Frm
         Me.SizeLabel3Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel3Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel3Alt.Location = New System.Drawing.Point(132, 110)
-        Me.SizeLabel3Alt.Name = "S_3a_Lbl"
+        Me.SizeLabel3Alt.Name = "SizeLabel3Alt"
         Me.SizeLabel3Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel3Alt.TabIndex = 43
         '
@@ -1785,7 +1785,7 @@ Partial Class Main_Frm
         Me.SizeLabel3.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel3.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel3.Location = New System.Drawing.Point(20, 110)
-        Me.SizeLabel3.Name = "S_3_Lbl"
+        Me.SizeLabel3.Name = "SizeLabel3"
         Me.SizeLabel3.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel3.TabIndex = 42
         Me.SizeLabel3.Text = "0"
@@ -1796,7 +1796,7 @@ Partial Class Main_Frm
         Me.SizeLabel2Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel2Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel2Alt.Location = New System.Drawing.Point(132, 69)
-        Me.SizeLabel2Alt.Name = "S_2a_Lbl"
+        Me.SizeLabel2Alt.Name = "SizeLabel2Alt"
         Me.SizeLabel2Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel2Alt.TabIndex = 41
         '
@@ -1806,7 +1806,7 @@ Partial Class Main_Frm
         Me.SizeLabel2.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel2.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel2.Location = New System.Drawing.Point(20, 69)
-        Me.SizeLabel2.Name = "S_2_Lbl"
+        Me.SizeLabel2.Name = "SizeLabel2"
         Me.SizeLabel2.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel2.TabIndex = 40
         Me.SizeLabel2.Text = "0"
@@ -1817,7 +1817,7 @@ Partial Class Main_Frm
         Me.SizeLabel1Alt.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel1Alt.ForeColor = System.Drawing.Color.Red
         Me.SizeLabel1Alt.Location = New System.Drawing.Point(132, 28)
-        Me.SizeLabel1Alt.Name = "S_1a_Lbl"
+        Me.SizeLabel1Alt.Name = "SizeLabel1Alt"
         Me.SizeLabel1Alt.Size = New System.Drawing.Size(0, 16)
         Me.SizeLabel1Alt.TabIndex = 39
         '
@@ -1827,7 +1827,7 @@ Partial Class Main_Frm
         Me.SizeLabel1.Font = New System.Drawing.Font("Verdana", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SizeLabel1.ForeColor = System.Drawing.Color.Yellow
         Me.SizeLabel1.Location = New System.Drawing.Point(20, 28)
-        Me.SizeLabel1.Name = "S_1_Lbl"
+        Me.SizeLabel1.Name = "SizeLabel1"
         Me.SizeLabel1.Size = New System.Drawing.Size(15, 16)
         Me.SizeLabel1.TabIndex = 38
         Me.SizeLabel1.Text = "0"
