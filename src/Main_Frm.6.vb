@@ -180,7 +180,7 @@ Partial Public Class Main_Frm
                 End If : KeyValue = "0" 'éeinitialisation
             End If
         Catch ex As Exception
-            AlertERROR("ToolsTaskY_Mnu_Click", ex.Message)
+            AlertERROR("Label12_Click", ex.Message)
         End Try
     End Sub
 

@@ -57,7 +57,7 @@ Partial Public Class Main_Frm
     Private Sub Label39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label39.Click
         Try
             Dim ap5 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\History"
-            If ReplaceFlag9 <> "0" Then
+            If ReplaceFlag12 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -72,7 +72,7 @@ Partial Public Class Main_Frm
     Private Sub Label40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label40.Click
         Try
             Dim ap6 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\WebCache"
-            If ReplaceFlag10 <> "0" Then
+            If ReplaceFlag13 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then

@@ -18,6 +18,17 @@ Public Class FormDriver
     Private WithEvents DialogWatch As New Timer With {.Interval = 20}
 
     Public Shared ReadOnly AppDir As String = Path.Combine(Application.StartupPath, "ctn")
+    Public Shared ReadOnly ErrorLog As String = Path.Combine(Application.StartupPath, "errorFile.log")
+    Public Const ProcessorName As String = "Test processor"
+
+    Shared Sub New()
+        ' Windows names the processor in its registry; Mono reads HKLM from files under
+        ' MONO_REGISTRY_PATH.
+        Dim registry = Path.Combine(Path.GetTempPath, Path.GetRandomFileName)
+        Dim processor = Directory.CreateDirectory(Path.Combine(registry, "LocalMachine/hardware/description/system/centralprocessor/0"))
+        File.WriteAllText(Path.Combine(processor.FullName, "values.xml"), $"<values><value name=""ProcessorNameString"" type=""string"">{ProcessorName}</value></values>")
+        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", registry)
+    End Sub
 
     ''' <param name="folders">folders to make under Root, such as "Local/Microsoft/Windows/History"</param>
     Public Sub New(ParamArray folders As String())
@@ -55,10 +66,10 @@ Public Class FormDriver
         GetType(Main_Frm).GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).SetValue(Form, value)
     End Sub
 
-    ''' <summary>Pumps the form's messages until done() holds or ten seconds have passed.</summary>
-    Public Sub WaitFor(done As Func(Of Boolean))
+    ''' <summary>Pumps the form's messages until done() holds or the seconds have passed.</summary>
+    Public Sub WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 10)
         Dim clock = Stopwatch.StartNew
-        Do Until done() OrElse clock.Elapsed.TotalSeconds > 10
+        Do Until done() OrElse clock.Elapsed.TotalSeconds > seconds
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop

@@ -1,0 +1,41 @@
+Imports System.IO
+
+''' <summary>
+''' With no key files, what the full version offers stays closed.
+''' </summary>
+Public Class LicenceTests
+    <Fact>
+    Public Sub ATargetsFolderDoesNotOpen()
+        Using driver As New FormDriver("Temp", "Local/Microsoft/Windows/History")
+            Dim form = driver.Start()
+            File.Delete(FormDriver.ErrorLog)
+            driver.Click(form.Label12)
+            driver.Click(form.Label39)
+            ' Mono opens no folder through the shell: a folder that the licence let through would
+            ' end in a logged failure.
+            Assert.False(File.Exists(FormDriver.ErrorLog))
+            Assert.Equal("0", driver.Field("KeyValue"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VerifyVersionRefusesWhatTheCallerLetThrough()
+        Using driver As New FormDriver("Temp")
+            driver.Start()
+            driver.SetField("KeyValue", "1")
+            GetType(Main_Frm).GetMethod("VerifyVersion", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(driver.Form, Nothing)
+            Assert.Equal("0", driver.Field("KeyValue"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AdminModeAsksToBuyAndStaysClosed()
+        Using driver As New FormDriver("Temp") With {.Answer = DialogResult.No}
+            Dim form = driver.Start()
+            driver.Click(form.ModAdminY_Mnu)
+            driver.WaitFor(Function() driver.Messages.Any)
+            Assert.Equal({"This needs the full version. Open the purchase page?"}, driver.Messages)
+            Assert.False(form.Panel_Admin.Visible)
+        End Using
+    End Sub
+End Class
