@@ -117,7 +117,7 @@ Partial Public Class Main_Frm
                 ' TotalVisibleMemorySize is reported in kilobytes (about 16777216 for 16 GiB). A
                 ' null value makes Long.Parse throw, which skips every label set after this point.
                 Ram_Lbl.Text = Convert.ToString(os("TotalVisibleMemorySize"))
-                Ram_Lbl.Text = GetSizeName(Long.Parse(Ram_Lbl.Text))
+                Ram_Lbl.Text = GetSizeName(Long.Parse(Ram_Lbl.Text) * 1024)
                 ' Commas are removed from the formatted size before " RAM" is appended.
                 Ram_Lbl.Text = Replace(Ram_Lbl.Text, ",", "") & " RAM"
 
