@@ -38,4 +38,25 @@ Public Class LicenceTests
             Assert.False(form.Panel_Admin.Visible)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub BuyAsksThenGoesToThePurchasePage()
+        Using driver As New FormDriver("Temp") With {.Answer = DialogResult.Yes}
+            Dim form = driver.Start()
+            File.Delete(FormDriver.ErrorLog)
+            driver.Click(form.BuyFullVersionY_Mnu)
+            Assert.Equal({"This needs the full version. Open the purchase page?"}, driver.Messages)
+            ' Mono opens no web page through the shell here; the failure is logged.
+            Assert.Contains("Error section [ BuyFullVersion_Mnu_Click ]", File.ReadAllText(FormDriver.ErrorLog))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveKeyWithoutKeyFilesSaysSo()
+        Using driver As New FormDriver("Temp")
+            Dim form = driver.Start()
+            driver.Click(form.SaveKeyY_Mnu)
+            Assert.Equal({"There are no key files to save."}, driver.Messages)
+        End Using
+    End Sub
 End Class

@@ -79,4 +79,15 @@ Public Class ProgramTests
             Assert.False(File.Exists(history))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AboutsFailureToOpenThePageIsLogged()
+        Using driver As New FormDriver("Temp")
+            Dim form = driver.Start()
+            File.Delete(FormDriver.ErrorLog)
+            driver.Click(form.AboutY_Mnu)
+            ' Mono opens no web page through the shell here.
+            Assert.Matches("Error section \[ About_Mnu_Click \]\s+Error message:\s+\S", File.ReadAllText(FormDriver.ErrorLog))
+        End Using
+    End Sub
 End Class
