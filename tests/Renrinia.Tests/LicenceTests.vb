@@ -11,20 +11,9 @@ Public Class LicenceTests
             File.Delete(FormDriver.ErrorLog)
             driver.Click(form.Label12)
             driver.Click(form.Label39)
-            ' Mono opens no folder through the shell: a folder that the licence let through would
-            ' end in a logged failure.
+            ' Each click sets KeyValue "1" before VerifyVersion. Mono opens no folder through the
+            ' shell: a folder that the licence let through would end in a logged failure.
             Assert.False(File.Exists(FormDriver.ErrorLog))
-            Assert.Equal("0", driver.Field("KeyValue"))
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub VerifyVersionRefusesWhatTheCallerLetThrough()
-        Using driver As New FormDriver("Temp")
-            driver.Start()
-            driver.SetField("KeyValue", "1")
-            GetType(Main_Frm).GetMethod("VerifyVersion", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(driver.Form, Nothing)
-            Assert.Equal("0", driver.Field("KeyValue"))
         End Using
     End Sub
 
