@@ -20,7 +20,7 @@ name=$( (grep -m1 '^model name' /proc/cpuinfo || grep -m1 -iE '^(cpu model|hardw
 printf '<values><value name="ProcessorNameString" type="string">%s</value></values>\n' "$name" > "$cpu/values.xml"
 export MONO_REGISTRY_PATH=$work/registry
 
-# A local CA, made once, and a certificate for the hosts that the code names.
+# A local CA, made once for this checkout, and a certificate for the hosts that the code names.
 certs=$here/certs
 if [ ! -f "$certs/host.pfx" ]; then
     mkdir -p "$certs"
@@ -33,8 +33,10 @@ if [ ! -f "$certs/host.pfx" ]; then
         -CAcreateserial -extfile "$certs/host.ext" -out "$certs/host.crt" 2>/dev/null
     openssl pkcs12 -export -inkey "$certs/host.key" -in "$certs/host.crt" -passout pass: \
         -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1 -out "$certs/host.pfx"
-    cert-sync --quiet --user "$certs/ca.crt"
 fi
+# Mono's user store is made to hold this CA alone: another checkout's CA of the same name would
+# stand in its place.
+cert-sync --quiet --user "$certs/ca.crt"
 
 # Mono runs a managed .exe found on PATH by its bare name, which fails outside its folder: the
 # cleanmgr.exe on PATH is a launcher.
