@@ -24,7 +24,7 @@ export MONO_REGISTRY_PATH=$work/registry
 certs=$here/certs
 if [ ! -f "$certs/host.pfx" ]; then
     mkdir -p "$certs"
-    openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Stand-in CA" \
+    openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=Stand-in CA $(date +%s)-$$" \
         -keyout "$certs/ca.key" -out "$certs/ca.crt" 2>/dev/null
     openssl req -newkey rsa:2048 -nodes -subj "/CN=vendor.example" \
         -keyout "$certs/host.key" -out "$certs/host.csr" 2>/dev/null
@@ -34,8 +34,8 @@ if [ ! -f "$certs/host.pfx" ]; then
     openssl pkcs12 -export -inkey "$certs/host.key" -in "$certs/host.crt" -passout pass: \
         -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1 -out "$certs/host.pfx"
 fi
-# Mono's user store is made to hold this CA alone: another checkout's CA of the same name would
-# stand in its place.
+# Mono's user store is made to hold this CA alone. Each CA has a name of its own, since cert-sync
+# keeps a CA of the same name from another checkout in its place.
 cert-sync --quiet --user "$certs/ca.crt"
 
 # Mono runs a managed .exe found on PATH by its bare name, which fails outside its folder: the
