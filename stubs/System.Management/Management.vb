@@ -26,7 +26,10 @@ Public Class ManagementObjectSearcher
                 found("Caption") = LineValue("/etc/os-release", "PRETTY_NAME=").Trim(""""c)
                 results.Add(found)
             Case "Win32_PhysicalMemory"
-                found("SerialNumber") = File.ReadAllText("/etc/machine-id").Trim
+                ' A machine with no id gives an empty serial number rather than no module, so that
+                ' the licence check still decides.
+                Const machineId As String = "/etc/machine-id"
+                found("SerialNumber") = If(File.Exists(machineId), File.ReadAllText(machineId).Trim, "")
                 results.Add(found)
         End Select
         Return results
