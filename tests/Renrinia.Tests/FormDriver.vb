@@ -58,13 +58,10 @@ Public Class FormDriver
         Application.DoEvents()
     End Sub
 
+    '''<summary>The value of one of the form's own fields.</summary>
     Public Function Field(name As String) As Object
         Return GetType(Main_Frm).GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Form)
     End Function
-
-    Public Sub SetField(name As String, value As Object)
-        GetType(Main_Frm).GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).SetValue(Form, value)
-    End Sub
 
     ''' <summary>Pumps the form's messages until done() holds or the seconds have passed.</summary>
     Public Sub WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 10)
