@@ -316,7 +316,7 @@ Partial Public Class Main_Frm
             For Lf As Integer = 0 To FilesSuppress_Lst.Items.Count - 1
 
                 ' List_Name keeps the index being deleted so that ErrorSuppress_Files can drop
-                ' exactly the entry that threw.
+                ' the entry that threw and the ones deleted before it.
                 List_Name = Lf
                 System.IO.File.Delete(FilesSuppress_Lst.Items(Lf).ToString)
                 NbrFileSupp += 1
@@ -344,11 +344,14 @@ Partial Public Class Main_Frm
         Try
             NbrFileSuppNone += 1
             NbrFileSuppNone_Lbl.Text = NbrFileSuppNone
-            FilesSuppress_Lst.Items.Remove(FilesSuppress_Lst.Items(List_Name))
+            For Lf As Integer = 0 To List_Name
+                FilesSuppress_Lst.Items.RemoveAt(0)
+            Next
             FilesSuppress_Lst.Refresh()
-            ' The pass restarts from index 0 over the shortened list. Example: with 5 queued files
-            ' and the third locked, the first two are deleted, the third is removed and counted in
-            ' NbrFileSuppNone, and the new pass walks the 4 entries left in the list.
+            ' The entries before List_Name were deleted in this pass, so they leave the list with
+            ' the one that threw, and the pass restarts from index 0 over the files not yet tried.
+            ' Example: with 5 queued files and the third locked, the first two are deleted, the
+            ' third is counted in NbrFileSuppNone, and the new pass walks the last 2.
             Invoke(New Suppress_Files(AddressOf DataSuppress_Files))
         Catch ex As Exception
             AlertERROR("ErrorSuppress_Files", ex.Message)
@@ -396,10 +399,12 @@ Partial Public Class Main_Frm
         Try
             NbrDirSuppNone += 1
             NbrDirSuppNone_Lbl.Text = NbrDirSuppNone
-            DirectorySuppress_Lst.Items.Remove(DirectorySuppress_Lst.Items(List_Name))
+            For Lf As Integer = 0 To List_Name
+                DirectorySuppress_Lst.Items.RemoveAt(0)
+            Next
             DirectorySuppress_Lst.Refresh()
-            ' Same retry as for files: the failing folder is removed from DirectorySuppress_Lst
-            ' and the list is walked again from index 0.
+            ' Same retry as for files: the failing folder and the ones deleted before it leave
+            ' DirectorySuppress_Lst, and the list is walked again from index 0.
             Invoke(New Suppress_Directory(AddressOf DataSuppress_Directory))
         Catch ex As Exception
             AlertERROR("ErrorSuppress_Directory", ex.Message)

@@ -44,6 +44,32 @@ Public Class CleanerTests
     End Sub
 
     <Fact>
+    Public Sub LockedFilesAndTheirFolderAreCountedOnceAsRemaining()
+        Using driver As New FormDriver("Temp/s1", "Temp/s2", "Temp/s3")
+            Dim temp = Path.Combine(driver.Root, "Temp")
+            For Each name In {"a.tmp", "b.tmp", "c.tmp", "d.tmp", "e.tmp", "s1/x", "s2/y", "s3/z"}
+                File.WriteAllText(Path.Combine(temp, name), name)
+            Next
+            ' An immutable file can't be deleted, even by root, as a file held open on Windows.
+            Dim locked = Path.Combine(temp, "c.tmp") & " " & Path.Combine(temp, "s2", "y")
+            Process.Start("chattr", "+i " & locked).WaitForExit()
+            Try
+                Dim form = driver.Start()
+                form.CheckBox1.Checked = True
+                driver.Click(form.Pic2_Analyser)
+
+                driver.Click(form.Pic2_CleanDir)
+                driver.WaitFor(Function() form.Pic2_CleanDir.Enabled)
+
+                Assert.Equal({"6", "2", "2", "1"}, {form.NbrFileSuppress_Lbl.Text, form.NbrFileSuppNone_Lbl.Text, form.NbrDirSuppress_Lbl.Text, form.NbrDirSuppNone_Lbl.Text})
+                Assert.Equal("8", File.ReadAllText(Path.Combine(FormDriver.AppDir, "count.txt")))
+            Finally
+                Process.Start("chattr", "-i " & locked).WaitForExit()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AMissingFoldersBoxCannotBeTickedAndTheLinksTickTheirGroup()
         Using driver As New FormDriver("Temp")
             Dim form = driver.Start()
