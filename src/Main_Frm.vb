@@ -118,8 +118,8 @@ Partial Public Class Main_Frm
                 ' null value makes Long.Parse throw, which skips every label set after this point.
                 Ram_Lbl.Text = Convert.ToString(os("TotalVisibleMemorySize"))
                 Ram_Lbl.Text = GetSizeName(Long.Parse(Ram_Lbl.Text) * 1024)
-                ' Commas are removed from the formatted size before " RAM" is appended.
-                Ram_Lbl.Text = Replace(Ram_Lbl.Text, ",", "") & " RAM"
+                ' " RAM" is appended to the formatted size, whose decimal separator is the culture's.
+                Ram_Lbl.Text = Ram_Lbl.Text & " RAM"
 
                 OSplateform_Btn.Text = Convert.ToString(os("Caption"))
             Next

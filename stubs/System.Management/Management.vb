@@ -1,7 +1,8 @@
 ' Stand-in for Windows Management Instrumentation (WMI), which Linux does not have. It answers
 ' the two WQL queries that the program sends from what this machine shows: the memory and the
 ' system's name from /proc/meminfo and /etc/os-release, and a memory module whose serial number
-' is the machine's id from /etc/machine-id (no SMBIOS memory devices are exposed here).
+' is the machine's id from /etc/machine-id, or the machine's name where that id is missing or
+' empty (no SMBIOS memory devices are exposed here).
 Imports System.Collections.ObjectModel
 Imports System.IO
 Imports System.Linq
@@ -26,10 +27,11 @@ Public Class ManagementObjectSearcher
                 found("Caption") = LineValue("/etc/os-release", "PRETTY_NAME=").Trim(""""c)
                 results.Add(found)
             Case "Win32_PhysicalMemory"
-                ' A machine with no id gives an empty serial number rather than no module, so that
-                ' the licence check still decides.
+                ' A machine with no id gives its name, never an empty serial number, which the
+                ' licence check would take as matching no key file.
                 Const machineId As String = "/etc/machine-id"
-                found("SerialNumber") = If(File.Exists(machineId), File.ReadAllText(machineId).Trim, "")
+                Dim serial = If(File.Exists(machineId), File.ReadAllText(machineId).Trim, "")
+                found("SerialNumber") = If(serial = "", Environment.MachineName, serial)
                 results.Add(found)
         End Select
         Return results

@@ -25,6 +25,14 @@ Public Class StartTests
             Assert.Equal("64 bits", form.Processor_Lbl.Text)
             Assert.Equal(FormDriver.ProcessorName, form.Processortype_Lbl.Text)
             Assert.Matches("^Cleaning Privacy \d+\.\d+\.\d+\.\d+$", form.Text)
+
+            ' In a culture with a decimal comma, the RAM keeps its decimals.
+            form.Close()
+            driver.Culture = "fr-FR"
+            Dim ram = driver.Start().Ram_Lbl.Text
+            Dim memTotal = CLng(File.ReadLines("/proc/meminfo").First(Function(line) line.StartsWith("MemTotal:")).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)(1))
+            Assert.EndsWith(" Go RAM", ram)
+            Assert.Equal(Math.Round(memTotal / 1024 / 1024, 2), Math.Round(Double.Parse(ram.Replace(" Go RAM", ""), New Globalization.CultureInfo("fr-FR")), 2))
         End Using
     End Sub
 
