@@ -397,11 +397,11 @@ Partial Public Class Main_Frm
                 MessageBox.Show(Trad_Txt_6)
             End If
 
-            ' Profiles are walked from 1 to ProfilCountChrome, using the count gathered in
-            ' VerifyDirectoryExist. If a delete throws, for example while the browser holds the
-            ' file open, the profiles after it are skipped and the error is reported.
+            ' Profiles are walked from 1 to 10, the numbers that VerifyDirectoryExist probes, since a
+            ' removed profile leaves a gap in the numbers. If a delete throws, for example while the
+            ' browser holds the file open, the profiles after it are skipped and the error is reported.
             If ProfilCountChrome > 0 Then
-                For i As Integer = 1 To ProfilCountChrome
+                For i As Integer = 1 To 10
                     If File.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Profile " & i & "\History") Then
                         File.Delete(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Profile " & i & "\History")
                     End If
@@ -432,10 +432,10 @@ Partial Public Class Main_Frm
                 MessageBox.Show(Trad_Txt_6)
             End If
 
-            ' Profiles are walked from 1 to ProfilCountEdge, and a throwing delete stops the loop
+            ' Profiles are walked from 1 to 10, as for Chrome, and a throwing delete stops the loop
             ' and reports the error.
             If ProfilCountEdge > 0 Then
-                For i As Integer = 1 To ProfilCountEdge
+                For i As Integer = 1 To 10
                     If File.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Profile " & i & "\History") Then
                         File.Delete(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Profile " & i & "\History")
                     End If

@@ -96,13 +96,13 @@ Partial Public Class Main_Frm
                     ' SizeCheck flag.
                     If CheckBox5.Checked = True Then
                         If ProfilCountChrome > 0 Then
-                            For j As Integer = 1 To ProfilCountChrome
+                            For j As Integer = 1 To 10
                                 ' "1" keeps DataSuppress_Directory from advancing Step_Clean after
                                 ' this profile; it must be set before each Invoke.
                                 ProfilClean = "1"
-                                ' Profiles are taken as numbered from 1 to ProfilCountChrome.
-                                ' Example: with ProfilCountChrome = 2, "Profile 1" and "Profile 2"
-                                ' are cleaned in the loop, then Default.
+                                ' Profiles 1 to 10 are tried, since their numbers can have gaps;
+                                ' a missing one is passed. Example: with "Profile 1" and
+                                ' "Profile 3", both are cleaned in the loop, then Default.
                                 Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Google\Chrome\User Data\Profile " & j & "\Cache"
                                 ' Control.Invoke returns only after the delegate has run, so each
                                 ' profile folder is listed and emptied before Dir_Maintenance is
@@ -153,7 +153,7 @@ Partial Public Class Main_Frm
                 Case "9" ''Chrome Code
                     If CheckBox9.Checked = True Then
                         If ProfilCountChrome > 0 Then
-                            For j As Integer = 1 To ProfilCountChrome
+                            For j As Integer = 1 To 10
                                 ProfilClean = "1"
                                 Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Google\Chrome\User Data\Profile " & j & "\Code Cache"
                                 Invoke(New Open_Files(AddressOf DataOpen_FilesDir))
@@ -169,7 +169,7 @@ Partial Public Class Main_Frm
                 Case "10" ''Edge Code
                     If CheckBox10.Checked = True Then
                         If ProfilCountEdge > 0 Then
-                            For j As Integer = 1 To ProfilCountEdge
+                            For j As Integer = 1 To 10
                                 ProfilClean = "1"
                                 Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Edge\User Data\Profile " & j & "\Code Cache"
                                 Invoke(New Open_Files(AddressOf DataOpen_FilesDir))
@@ -185,7 +185,7 @@ Partial Public Class Main_Frm
                 Case "11" ''Edge Cache
                     If CheckBox11.Checked = True Then
                         If ProfilCountEdge > 0 Then
-                            For j As Integer = 1 To ProfilCountEdge
+                            For j As Integer = 1 To 10
                                 ProfilClean = "1"
                                 Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Edge\User Data\Profile " & j & "\Cache"
                                 Invoke(New Open_Files(AddressOf DataOpen_FilesDir))
@@ -217,7 +217,7 @@ Partial Public Class Main_Frm
                 Case "14" ''Chrome IndexedDB  
                     If CheckBox14.Checked = True Then
                         If ProfilCountChrome > 0 Then
-                            For j As Integer = 1 To ProfilCountChrome
+                            For j As Integer = 1 To 10
                                 ProfilClean = "1"
                                 Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Google\Chrome\User Data\Profile " & j & "\IndexedDB"
                                 Invoke(New Open_Files(AddressOf DataOpen_FilesDir))
@@ -233,7 +233,7 @@ Partial Public Class Main_Frm
                 Case "15" ''Edge IndexedDB
                     If CheckBox15.Checked = True Then
                         If ProfilCountEdge > 0 Then
-                            For j As Integer = 1 To ProfilCountEdge
+                            For j As Integer = 1 To 10
                                 ProfilClean = "1"
                                 Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Edge\User Data\Profile " & j & "\IndexedDB"
                                 Invoke(New Open_Files(AddressOf DataOpen_FilesDir))

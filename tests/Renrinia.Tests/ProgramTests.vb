@@ -48,7 +48,8 @@ Public Class ProgramTests
     <InlineData("Local/Google/Chrome/User Data", "Pic2_delChromeH", "Delete the Chrome history?")>
     <InlineData("Local/Microsoft/Edge/User Data", "Pic2_delEdgeH", "Delete the Edge history?")>
     Public Sub DeleteHistoryAsksThenDeletesEveryProfilesHistory(userData As String, button As String, question As String)
-        Dim profiles = {"Default", "Profile 1", "Profile 2"}
+        ' Profile 2 was removed: the numbers have a gap.
+        Dim profiles = {"Default", "Profile 1", "Profile 3"}
         Using driver As New FormDriver(profiles.Select(Function(profile) Path.Combine(userData, profile)).ToArray)
             Dim histories = profiles.Select(Function(profile) Path.Combine(driver.Root, userData, profile, "History")).ToArray
             For Each history In histories
