@@ -282,6 +282,10 @@ Partial Public Class Main_Frm
                 AlertERROR("DataOpen_Files", ex.Message)
 
             End Try
+        ElseIf ProfilClean = "0" Then
+            ' A missing folder has nothing to delete, so its step ends here.
+            Step_Clean += 1
+            Start_Clean()
         End If
     End Sub
 

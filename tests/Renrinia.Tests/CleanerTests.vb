@@ -29,6 +29,8 @@ Public Class CleanerTests
             File.WriteAllText(Path.Combine(temp, "sub", "b.tmp"), "b")
             Dim form = driver.Start()
             form.CheckBox1.Checked = True
+            ' Ticked as the system group's "all" link ticks it, with its folder missing: the step is passed.
+            form.CheckBox12.Checked = True
             driver.Click(form.Pic2_Analyser)
 
             driver.Click(form.Pic2_CleanDir)
