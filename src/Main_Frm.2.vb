@@ -254,16 +254,15 @@ Partial Public Class Main_Frm
 
             ' With no count file the counter and the status label keep their current values.
             If File.Exists(App_Dir & "count.txt") Then
-                Dim lecteur As StreamReader
-                lecteur = New StreamReader(App_Dir & "count.txt")
-                ' The file text is converted to Integer implicitly. Empty or non-numeric text, or
-                ' a value outside the Integer range, throws here and is reported below, leaving
-                ' the previous count in place.
-                CounterSuppress = lecteur.ReadToEnd
-                ' Uses Trad_Txt_1, so the language file must be loaded before this runs. Otherwise
-                ' the prefix is empty and the label reads " > 12" for a count of 12.
-                NbreCtnsupress_Lbl.Text = Trad_Txt_1 & " > " & CounterSuppress.ToString
-                lecteur.Close()
+                Using lecteur As New StreamReader(App_Dir & "count.txt")
+                    ' The file text is converted to Integer implicitly. Empty or non-numeric text, or
+                    ' a value outside the Integer range, throws here and is reported below, leaving
+                    ' the previous count in place. Using closes the file either way.
+                    CounterSuppress = lecteur.ReadToEnd
+                    ' Uses Trad_Txt_1, so the language file must be loaded before this runs. Otherwise
+                    ' the prefix is empty and the label reads " > 12" for a count of 12.
+                    NbreCtnsupress_Lbl.Text = Trad_Txt_1 & " > " & CounterSuppress.ToString
+                End Using
             End If
 
         Catch ex As Exception

@@ -22,30 +22,30 @@ Partial Public Class Main_Frm
             ' Both key files must be in App_Dir, which must end with a path separator because the
             ' file names are appended directly.
             If System.IO.File.Exists(App_Dir & "key.key") And System.IO.File.Exists(App_Dir & "key1.key") = True Then
-                Dim folderDlg As New FolderBrowserDialog
-                folderDlg.RootFolder = System.Environment.SpecialFolder.Desktop
-                ' Trad_Txt_12 is the prompt shown in the folder dialog; Trad_Txt_14 reports
-                ' success and Trad_Txt_13 reports missing key files.
-                folderDlg.Description = Trad_Txt_12
-                folderDlg.ShowDialog()
-                ' A cancelled dialog leaves SelectedPath empty, so nothing is copied.
-                If String.IsNullOrEmpty(folderDlg.SelectedPath) Then Return
-                ' File.Copy without overwrite fails if the target exists, so older copies are
-                ' deleted first.
-                If File.Exists(folderDlg.SelectedPath & "\key.key") Then
-                    File.Delete(folderDlg.SelectedPath & "\key.key")
-                End If
+                Using folderDlg As New FolderBrowserDialog
+                    folderDlg.RootFolder = System.Environment.SpecialFolder.Desktop
+                    ' Trad_Txt_12 is the prompt shown in the folder dialog; Trad_Txt_14 reports
+                    ' success and Trad_Txt_13 reports missing key files.
+                    folderDlg.Description = Trad_Txt_12
+                    folderDlg.ShowDialog()
+                    ' A cancelled dialog leaves SelectedPath empty, so nothing is copied.
+                    If String.IsNullOrEmpty(folderDlg.SelectedPath) Then Return
+                    ' File.Copy without overwrite fails if the target exists, so older copies are
+                    ' deleted first.
+                    If File.Exists(folderDlg.SelectedPath & "\key.key") Then
+                        File.Delete(folderDlg.SelectedPath & "\key.key")
+                    End If
 
-                If File.Exists(folderDlg.SelectedPath & "\key1.key") Then
-                    File.Delete(folderDlg.SelectedPath & "\key1.key")
-                End If
+                    If File.Exists(folderDlg.SelectedPath & "\key1.key") Then
+                        File.Delete(folderDlg.SelectedPath & "\key1.key")
+                    End If
 
-                ' If the second copy fails, the first file stays in the chosen folder and the
-                ' error goes to AlertERROR.
-                File.Copy(App_Dir & "key.key", folderDlg.SelectedPath & "\key.key")
-                File.Copy(App_Dir & "key1.key", folderDlg.SelectedPath & "\key1.key")
-                MessageBox.Show(Trad_Txt_14, "Cleaning Privacy", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                folderDlg.Dispose()
+                    ' If the second copy fails, the first file stays in the chosen folder and the
+                    ' error goes to AlertERROR.
+                    File.Copy(App_Dir & "key.key", folderDlg.SelectedPath & "\key.key")
+                    File.Copy(App_Dir & "key1.key", folderDlg.SelectedPath & "\key1.key")
+                    MessageBox.Show(Trad_Txt_14, "Cleaning Privacy", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End Using
             Else
                 MessageBox.Show(Trad_Txt_13, "Cleaning Privacy", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
