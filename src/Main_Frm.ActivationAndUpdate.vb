@@ -3,7 +3,6 @@ Imports System.Net
 Imports System.Management
 Imports System.Net.Http
 
-Imports Renrinia.InstalledBrowser
 Imports Microsoft.Win32.Registry
 Imports Microsoft.Win32
 

@@ -1,11 +1,3 @@
-Imports Renrinia.Cls_Efface_track_Files_log
-Imports Renrinia.Cls_Privacy
-Imports Renrinia.Cls_RemoveAllDirectory
-Imports Renrinia.Cls_System_Optimiz
-Imports Renrinia.Cls_PermanentExeK
-Imports Renrinia.Cls_CountCrap
-Imports Renrinia.Cls_Return_Val_Setup
-Imports Renrinia.Cls_WinPERS_Search
 Imports System.IO
 Imports System.Linq.Expressions
 Imports System.Net.Security
