@@ -232,93 +232,93 @@ Partial Public Class Main_Frm
                         ' VerifySizeval = 0 writes the main label; any other value writes the
                         ' matching Alt label.
                         If VerifySizeval = 0 Then
-                            SizeLabel1.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel1.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel1Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel1Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "1"
                         If VerifySizeval = 0 Then
-                            SizeLabel2.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel2.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel2Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel2Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "2"
                         If VerifySizeval = 0 Then
-                            SizeLabel3.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel3.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel3Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel3Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "3"
                         If VerifySizeval = 0 Then
-                            SizeLabel4.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel4.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel4Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel4Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "4"
                         If VerifySizeval = 0 Then
-                            SizeLabel5.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel5.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel5Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel5Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "5"
                         If VerifySizeval = 0 Then
-                            SizeLabel6.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel6.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel6Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel6Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "6"
                         If VerifySizeval = 0 Then
-                            SizeLabel7.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel7.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel7Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel7Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "7"
                         If VerifySizeval = 0 Then
-                            SizeLabel8.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel8.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel8Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel8Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "8"
                         If VerifySizeval = 0 Then
-                            SizeLabel9.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel9.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel9Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel9Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "9"
                         If VerifySizeval = 0 Then
-                            SizeLabel10.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel10.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel10Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel10Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "10"
                         If VerifySizeval = 0 Then
-                            SizeLabel11.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel11.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel11Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel11Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "11"
                         If VerifySizeval = 0 Then
-                            SizeLabel14.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel14.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel14Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel14Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "12"
                         If VerifySizeval = 0 Then
-                            SizeLabel15.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel15.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel15Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel15Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "13"
                         If VerifySizeval = 0 Then
-                            SizeLabel12.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel12.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel12Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel12Alt.Text = GetSizeName(folderSize)
                         End If
                     Case "14"
                         If VerifySizeval = 0 Then
-                            SizeLabel13.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel13.Text = GetSizeName(folderSize)
                         Else
-                            SizeLabel13Alt.Text = GetSizeName(Long.Parse(folderSize))
+                            SizeLabel13Alt.Text = GetSizeName(folderSize)
                         End If
                 End Select
                 CntIncre += 1
@@ -378,7 +378,6 @@ Partial Public Class Main_Frm
 
             ' Effectue la conversion.
             While nRet > 1024
-                Convert.ToInt64(nRet)
                 nRet /= 1024
                 nIdent += 1
             End While
