@@ -319,9 +319,9 @@ Partial Public Class Main_Frm
         Try
             For Lf As Integer = 0 To FilesSuppress_Lst.Items.Count - 1
 
-                ' List_Name keeps the index being deleted so that ErrorSuppress_Files can drop
+                ' List_Index keeps the index being deleted so that ErrorSuppress_Files can drop
                 ' the entry that threw and the ones deleted before it.
-                List_Name = Lf
+                List_Index = Lf
                 System.IO.File.Delete(FilesSuppress_Lst.Items(Lf).ToString)
                 NbrFileSupp += 1
                 NbrFileSuppress_Lbl.Text = NbrFileSupp.ToString
@@ -348,11 +348,11 @@ Partial Public Class Main_Frm
         Try
             NbrFileSuppNone += 1
             NbrFileSuppNone_Lbl.Text = NbrFileSuppNone
-            For Lf As Integer = 0 To List_Name
+            For Lf As Integer = 0 To List_Index
                 FilesSuppress_Lst.Items.RemoveAt(0)
             Next
             FilesSuppress_Lst.Refresh()
-            ' The entries before List_Name were deleted in this pass, so they leave the list with
+            ' The entries before List_Index were deleted in this pass, so they leave the list with
             ' the one that threw, and the pass restarts from index 0 over the files not yet tried.
             ' Example: with 5 queued files and the third locked, the first two are deleted, the
             ' third is counted in NbrFileSuppNone, and the new pass walks the last 2.
@@ -369,7 +369,7 @@ Partial Public Class Main_Frm
     Private Sub DataSuppress_Directory()
         Try
             For Lf As Integer = 0 To DirectorySuppress_Lst.Items.Count - 1
-                List_Name = Lf
+                List_Index = Lf
                 ' With recursive True, anything still inside the folder is removed along with it,
                 ' including entries that were never queued.
                 System.IO.Directory.Delete(DirectorySuppress_Lst.Items(Lf).ToString, True)
@@ -403,7 +403,7 @@ Partial Public Class Main_Frm
         Try
             NbrDirSuppNone += 1
             NbrDirSuppNone_Lbl.Text = NbrDirSuppNone
-            For Lf As Integer = 0 To List_Name
+            For Lf As Integer = 0 To List_Index
                 DirectorySuppress_Lst.Items.RemoveAt(0)
             Next
             DirectorySuppress_Lst.Refresh()

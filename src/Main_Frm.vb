@@ -20,7 +20,7 @@ Partial Public Class Main_Frm
     Private Timegeneration As New Stopwatch         '' Timer optimiz
     Private VerifyTimerStart As String = "0"        '' Verify valid timer
     Private VerifyStart As Integer = 0              '' Verif Optimisator
-    Private List_Name As Integer = 0                '' List name for increment count files unnamed
+    Private List_Index As Integer = 0               '' Index of the entry being deleted from a list
     Private Step_Clean As Integer = 0               '' Count step for verify start
     Private Dir_Maintenance As String = ""
     Private NbrFileSupp As Integer = 0
