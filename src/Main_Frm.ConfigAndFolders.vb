@@ -169,9 +169,9 @@ Partial Public Class Main_Frm
     End Sub
     Private Sub Label12_Click(sender As Object, e As EventArgs) Handles Label12.Click
         Try
-            ' A ReplaceFlag1 of "0" turns the click into a no-op. KeyValue is set to "1" before
+            ' A DirectoryExist1 of "0" turns the click into a no-op. KeyValue is set to "1" before
             ' VerifyVersion, and the folder opens only if it is still "1" afterwards.
-            If Not ReplaceFlag1 = "0" Then
+            If Not DirectoryExist1 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     ' With a folder path, Process.Start opens the folder in the shell. A folder
@@ -186,7 +186,7 @@ Partial Public Class Main_Frm
 
     Private Sub Label13_Click(sender As Object, e As EventArgs) Handles Label13.Click
         Try
-            If Not ReplaceFlag2 = "0" Then
+            If Not DirectoryExist2 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     ' AppData is the roaming profile folder, so this opens the user's Recent items
@@ -201,7 +201,7 @@ Partial Public Class Main_Frm
 
     Private Sub Label14_Click(sender As Object, e As EventArgs) Handles Label14.Click
         Try
-            If Not ReplaceFlag3 = "0" Then
+            If Not DirectoryExist3 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     Process.Start(GetFolderPath(SpecialFolder.Windows) + "\Temp")
@@ -214,7 +214,7 @@ Partial Public Class Main_Frm
 
     Private Sub Label15_Click(sender As Object, e As EventArgs) Handles Label15.Click
         Try
-            If Not ReplaceFlag4 = "0" Then
+            If Not DirectoryExist4 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     Process.Start(GetFolderPath(SpecialFolder.Windows) + "\Prefetch")
@@ -227,7 +227,7 @@ Partial Public Class Main_Frm
 
     Private Sub Label16_Click(sender As Object, e As EventArgs) Handles Label16.Click
         Try
-            If Not ReplaceFlag5 = "0" Then
+            If Not DirectoryExist5 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     ' This path points at the Default profile only. Caches of other browser
@@ -241,12 +241,12 @@ Partial Public Class Main_Frm
     End Sub
 
     ''' <summary>
-    ''' The ReplaceFlag numbers do not follow the label numbers. Label21 uses ReplaceFlag9, Label22
-    ''' uses ReplaceFlag10 and Label25 uses ReplaceFlag11.
+    ''' The DirectoryExist numbers do not follow the label numbers. Label21 uses DirectoryExist9,
+    ''' Label22 uses DirectoryExist10 and Label25 uses DirectoryExist11.
     ''' </summary>
     Private Sub Label21_Click(sender As Object, e As EventArgs) Handles Label21.Click
         Try
-            If Not ReplaceFlag9 = "0" Then
+            If Not DirectoryExist9 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     Process.Start(Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Google\Chrome\User Data\Default\Code Cache")
@@ -259,7 +259,7 @@ Partial Public Class Main_Frm
 
     Private Sub Label25_Click(sender As Object, e As EventArgs) Handles Label25.Click
         Try
-            If Not ReplaceFlag11 = "0" Then
+            If Not DirectoryExist11 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     Process.Start(Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Edge\User Data\Default\Cache")
@@ -272,7 +272,7 @@ Partial Public Class Main_Frm
 
     Private Sub Label22_Click(sender As Object, e As EventArgs) Handles Label22.Click
         Try
-            If Not ReplaceFlag10 = "0" Then
+            If Not DirectoryExist10 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     Process.Start(Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Edge\User Data\Default\Code Cache")
@@ -284,7 +284,7 @@ Partial Public Class Main_Frm
     End Sub
     Private Sub Label17_Click(sender As Object, e As EventArgs) Handles Label17.Click
         Try
-            If Not ReplaceFlag6 = "0" Then
+            If Not DirectoryExist6 = "0" Then
                 KeyValue = "1" : VerifyVersion()
                 If KeyValue = "1" Then
                     Process.Start(Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Windows\INetCache\IE")

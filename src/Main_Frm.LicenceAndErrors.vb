@@ -11,7 +11,7 @@ Partial Public Class Main_Frm
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label18.Click
         Try
             Dim ap As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\MicrosoftEdge\Cache"
-            If ReplaceFlag7 <> "0" Then
+            If DirectoryExist7 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -27,7 +27,7 @@ Partial Public Class Main_Frm
     Private Sub Label19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label19.Click
         Try
             Dim ap4 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Mozilla\Firefox\Profiles"
-            If ReplaceFlag8 <> "0" Then
+            If DirectoryExist8 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -42,7 +42,7 @@ Partial Public Class Main_Frm
     Private Sub Label38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label38.Click
         Try
             Dim ap9 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\IndexedDB"
-            If ReplaceFlag14 <> "0" Then
+            If DirectoryExist14 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -57,7 +57,7 @@ Partial Public Class Main_Frm
     Private Sub Label39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label39.Click
         Try
             Dim ap5 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\History"
-            If ReplaceFlag12 <> "0" Then
+            If DirectoryExist12 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -72,7 +72,7 @@ Partial Public Class Main_Frm
     Private Sub Label40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label40.Click
         Try
             Dim ap6 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\WebCache"
-            If ReplaceFlag13 <> "0" Then
+            If DirectoryExist13 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -88,7 +88,7 @@ Partial Public Class Main_Frm
     Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
         Try
             Dim ap7 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\IndexedDB"
-            If ReplaceFlag15 <> "0" Then
+            If DirectoryExist15 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
@@ -120,15 +120,15 @@ Partial Public Class Main_Frm
     End Sub
 
     Private Sub Toutinternet_Lbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toutinternet_Lbl.Click
-        If ReplaceFlag5 <> "0" Then CheckBox5.Checked = True
-        If ReplaceFlag6 <> "0" Then CheckBox6.Checked = True
-        If ReplaceFlag7 <> "0" Then CheckBox7.Checked = True
-        If ReplaceFlag8 <> "0" Then CheckBox8.Checked = True
-        If ReplaceFlag9 <> "0" Then CheckBox9.Checked = True
-        If ReplaceFlag10 <> "0" Then CheckBox10.Checked = True
-        If ReplaceFlag11 <> "0" Then CheckBox11.Checked = True
-        If ReplaceFlag14 <> "0" Then CheckBox14.Checked = True
-        If ReplaceFlag15 <> "0" Then CheckBox15.Checked = True
+        If DirectoryExist5 <> "0" Then CheckBox5.Checked = True
+        If DirectoryExist6 <> "0" Then CheckBox6.Checked = True
+        If DirectoryExist7 <> "0" Then CheckBox7.Checked = True
+        If DirectoryExist8 <> "0" Then CheckBox8.Checked = True
+        If DirectoryExist9 <> "0" Then CheckBox9.Checked = True
+        If DirectoryExist10 <> "0" Then CheckBox10.Checked = True
+        If DirectoryExist11 <> "0" Then CheckBox11.Checked = True
+        If DirectoryExist14 <> "0" Then CheckBox14.Checked = True
+        If DirectoryExist15 <> "0" Then CheckBox15.Checked = True
     End Sub
 
     Private Sub Aucuninternet_Lbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Aucuninternet_Lbl.Click

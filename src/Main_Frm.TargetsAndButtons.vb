@@ -20,7 +20,7 @@ Partial Public Class Main_Frm
 
     ''' <summary>
     ''' For every target folder that does not exist, this unchecks its box and sets the matching
-    ''' ReplaceFlag to "0". An exception skips the remaining checks and is reported through
+    ''' DirectoryExist to "0". An exception skips the remaining checks and is reported through
     ''' AlertERROR.
     ''' </summary>
     Private Sub VerifyDirectoryExist()
@@ -28,64 +28,64 @@ Partial Public Class Main_Frm
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("temp")) Then
                 CheckBox1.Checked = False
-                ReplaceFlag1 = "0"
+                DirectoryExist1 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("AppData") & "\Microsoft\Windows\Recent") Then
                 CheckBox2.Checked = False
-                ReplaceFlag2 = "0"
+                DirectoryExist2 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Temp") Then
                 CheckBox3.Checked = False
-                ReplaceFlag3 = "0"
+                DirectoryExist3 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetFolderPath(Environment.SpecialFolder.Windows) & "\Prefetch") Then
                 CheckBox4.Checked = False
-                ReplaceFlag4 = "0"
+                DirectoryExist4 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\Cache") Then
                 CheckBox5.Checked = False
-                ReplaceFlag5 = "0"
+                DirectoryExist5 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\INetCache\IE") Then
                 CheckBox6.Checked = False
-                ReplaceFlag6 = "0"
+                DirectoryExist6 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\MicrosoftEdge\Cache") Then
                 CheckBox7.Checked = False
-                ReplaceFlag7 = "0"
+                DirectoryExist7 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Mozilla\Firefox\Profiles") Then
                 CheckBox8.Checked = False
-                ReplaceFlag8 = "0"
+                DirectoryExist8 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\Code Cache") Then
                 CheckBox9.Checked = False
-                ReplaceFlag9 = "0"
+                DirectoryExist9 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\Code Cache") Then
                 CheckBox10.Checked = False
-                ReplaceFlag10 = "0"
+                DirectoryExist10 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\Cache") Then
                 CheckBox11.Checked = False
-                ReplaceFlag11 = "0"
+                DirectoryExist11 = "0"
             End If
 
             ' No checkbox is unchecked here, unlike the other folders. CheckBox12 is only held off
             ' later by the click handler.
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\History") Then
 
-                ReplaceFlag12 = "0"
+                DirectoryExist12 = "0"
             End If
 
 
@@ -107,28 +107,28 @@ Partial Public Class Main_Frm
 
             ' One is added for the Default profile, so Profile 1 and Profile 2 present shows 3.
             ' The label is set only when the Default cache folder was found.
-            If ReplaceFlag5 <> "0" Then
+            If DirectoryExist5 <> "0" Then
                 ProfilChrome_Lbl.Text = ProfilCountChrome + 1
             End If
-            If ReplaceFlag11 <> "0" Then
+            If DirectoryExist11 <> "0" Then
                 ProfilEdge_Lbl.Text = ProfilCountEdge + 1
             End If
 
 
             ' As with History, only the flag is set, and CheckBox13 is left as it is.
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\WebCache") Then
-                ReplaceFlag13 = "0"
+                DirectoryExist13 = "0"
             End If
 
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\IndexedDB") Then
                 CheckBox14.Checked = False
-                ReplaceFlag14 = "0"
+                DirectoryExist14 = "0"
             End If
 
             If Not Directory.Exists(Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\IndexedDB") Then
                 CheckBox15.Checked = False
-                ReplaceFlag15 = "0"
+                DirectoryExist15 = "0"
             End If
         Catch ex As Exception
             AlertERROR("VerifyDirectoryExist", ex.Message)
@@ -150,92 +150,92 @@ Partial Public Class Main_Frm
 
             Case "CheckBox1"
 
-                If ReplaceFlag1 = "0" Then
+                If DirectoryExist1 = "0" Then
                     CheckBox1.Checked = False
                 End If
 
             Case "CheckBox2"
 
-                If ReplaceFlag2 = "0" Then
+                If DirectoryExist2 = "0" Then
                     CheckBox2.Checked = False
                 End If
 
             Case "CheckBox3"
 
-                If ReplaceFlag3 = "0" Then
+                If DirectoryExist3 = "0" Then
                     CheckBox3.Checked = False
                 End If
 
             Case "CheckBox4"
 
-                If ReplaceFlag4 = "0" Then
+                If DirectoryExist4 = "0" Then
                     CheckBox4.Checked = False
                 End If
 
             Case "CheckBox5"
 
-                If ReplaceFlag5 = "0" Then
+                If DirectoryExist5 = "0" Then
                     CheckBox5.Checked = False
                 End If
 
             Case "CheckBox6"
 
-                If ReplaceFlag6 = "0" Then
+                If DirectoryExist6 = "0" Then
                     CheckBox6.Checked = False
                 End If
 
             Case "CheckBox7"
 
-                If ReplaceFlag7 = "0" Then
+                If DirectoryExist7 = "0" Then
                     CheckBox7.Checked = False
                 End If
 
             Case "CheckBox8"
 
-                If ReplaceFlag8 = "0" Then
+                If DirectoryExist8 = "0" Then
                     CheckBox8.Checked = False
                 End If
 
             Case "CheckBox9"
 
-                If ReplaceFlag9 = "0" Then
+                If DirectoryExist9 = "0" Then
                     CheckBox9.Checked = False
                 End If
 
             Case "CheckBox10"
 
-                If ReplaceFlag10 = "0" Then
+                If DirectoryExist10 = "0" Then
                     CheckBox10.Checked = False
                 End If
 
             Case "CheckBox11"
 
-                If ReplaceFlag11 = "0" Then
+                If DirectoryExist11 = "0" Then
                     CheckBox11.Checked = False
                 End If
 
             Case "CheckBox12"
 
-                If ReplaceFlag12 = "0" Then
+                If DirectoryExist12 = "0" Then
                     CheckBox12.Checked = False
                 End If
 
 
             Case "CheckBox13"
 
-                If ReplaceFlag13 = "0" Then
+                If DirectoryExist13 = "0" Then
                     CheckBox13.Checked = False
                 End If
 
             Case "CheckBox14"
 
-                If ReplaceFlag14 = "0" Then
+                If DirectoryExist14 = "0" Then
                     CheckBox14.Checked = False
                 End If
 
             Case "CheckBox15"
 
-                If ReplaceFlag15 = "0" Then
+                If DirectoryExist15 = "0" Then
                     CheckBox15.Checked = False
                 End If
 

@@ -13,7 +13,7 @@ Public Class StartTests
             Dim form = driver.Start()
 
             Assert.Equal({True, False, False, True}, {form.CheckBox1.Checked, form.CheckBox2.Checked, form.CheckBox12.Checked, form.CheckBox13.Checked})
-            Assert.Equal("0", driver.Field("ReplaceFlag2"))
+            Assert.Equal("0", driver.Field("DirectoryExist2"))
             Assert.False(form.CheckBox5.Checked)
             Assert.False(form.Toutinternet_Lbl.Enabled)
             Assert.Equal("5 octets", form.SizeLabel1.Text)
