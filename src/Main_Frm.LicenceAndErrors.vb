@@ -10,12 +10,11 @@ Partial Public Class Main_Frm
 
     Private Sub Label18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label18.Click
         Try
-            Dim ap As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\MicrosoftEdge\Cache"
             If DirectoryExist7 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
-                    Call System.Diagnostics.Process.Start(ap)
+                    Call System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\MicrosoftEdge\Cache")
                 End If
                 KeyValue = "0"
             End If
@@ -26,12 +25,11 @@ Partial Public Class Main_Frm
 
     Private Sub Label19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label19.Click
         Try
-            Dim ap4 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Mozilla\Firefox\Profiles"
             If DirectoryExist8 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
-                    Call System.Diagnostics.Process.Start(ap4)
+                    Call System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Mozilla\Firefox\Profiles")
                 End If
                 KeyValue = "0"
             End If
@@ -41,12 +39,11 @@ Partial Public Class Main_Frm
     End Sub
     Private Sub Label38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label38.Click
         Try
-            Dim ap9 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\IndexedDB"
             If DirectoryExist14 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
-                    Call System.Diagnostics.Process.Start(ap9)
+                    Call System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\IndexedDB")
                 End If
                 KeyValue = "0"
             End If
@@ -56,12 +53,11 @@ Partial Public Class Main_Frm
     End Sub
     Private Sub Label39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label39.Click
         Try
-            Dim ap5 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\History"
             If DirectoryExist12 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
-                    Call System.Diagnostics.Process.Start(ap5)
+                    Call System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\History")
                 End If
                 KeyValue = "0"
             End If
@@ -71,12 +67,11 @@ Partial Public Class Main_Frm
     End Sub
     Private Sub Label40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label40.Click
         Try
-            Dim ap6 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\WebCache"
             If DirectoryExist13 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
-                    Call System.Diagnostics.Process.Start(ap6)
+                    Call System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\WebCache")
                 End If
                 KeyValue = "0"
             End If
@@ -87,12 +82,11 @@ Partial Public Class Main_Frm
     End Sub
     Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
         Try
-            Dim ap7 As String = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\IndexedDB"
             If DirectoryExist15 <> "0" Then
                 KeyValue = "1"
                 VerifyVersion()
                 If KeyValue = "1" Then
-                    Call System.Diagnostics.Process.Start(ap7)
+                    Call System.Diagnostics.Process.Start(System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\IndexedDB")
                 End If
                 KeyValue = "0"
             End If
@@ -359,7 +353,6 @@ Partial Public Class Main_Frm
     End Sub
     Public Function AlertERROR(ByVal numERROR As String, ByVal NotifERROR As String) As String
         Dim messboxerror As String = Trad_Txt_5 & " " & numERROR
-        Dim errornumber As String = numERROR
         Dim errFil As IO.StreamWriter = IO.File.AppendText(Application.StartupPath & "\errorFile.log")
         errFil.Write("".PadRight(82, "-"c))
         errFil.WriteLine()
@@ -373,7 +366,7 @@ Partial Public Class Main_Frm
         errFil.WriteLine()
         errFil.Close()
         If DebugAPP = 1 Then MessageBox.Show(messboxerror, "Cleaning Privacy", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Return errornumber
+        Return numERROR
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -98,7 +98,6 @@ Partial Public Class Main_Frm
         Try
             Dim scope As New Management.ManagementObjectSearcher("SELECT TotalVisibleMemorySize, Caption FROM Win32_OperatingSystem")
             Dim results As Management.ManagementObjectCollection = scope.Get()
-            Dim plateforme As Object
             ' The version is appended to the window title on every call, so this method must run
             ' only once, as it does from Load.
             Text += " " & My.Application.Info.Version.ToString
@@ -127,8 +126,7 @@ Partial Public Class Main_Frm
 
             ' GetValue returns Nothing when the key is missing, and Convert.ToString then gives an
             ' empty label instead of throwing.
-            plateforme = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0\", "ProcessorNameString", Nothing)
-            Processortype_Lbl.Text = Convert.ToString(plateforme)
+            Processortype_Lbl.Text = Convert.ToString(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0\", "ProcessorNameString", Nothing))
 
         Catch ex As Exception
             AlertERROR("InfoSys", ex.Message)
