@@ -156,7 +156,7 @@ Partial Class Main_Frm
         Me.Processortype_Lbl = New System.Windows.Forms.Label()
         Me.Ram_Lbl = New System.Windows.Forms.Label()
         Me.Processor_Lbl = New System.Windows.Forms.Label()
-        Me.OSplateform_Btn = New System.Windows.Forms.Label()
+        Me.OSplateform_Lbl = New System.Windows.Forms.Label()
         Me.OSversion_Lbl = New System.Windows.Forms.Label()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
@@ -2041,7 +2041,7 @@ Partial Class Main_Frm
         Me.Panel2.Controls.Add(Me.Processortype_Lbl)
         Me.Panel2.Controls.Add(Me.Ram_Lbl)
         Me.Panel2.Controls.Add(Me.Processor_Lbl)
-        Me.Panel2.Controls.Add(Me.OSplateform_Btn)
+        Me.Panel2.Controls.Add(Me.OSplateform_Lbl)
         Me.Panel2.Controls.Add(Me.OSversion_Lbl)
         Me.Panel2.Controls.Add(Me.PictureBox3)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
@@ -2083,16 +2083,16 @@ Partial Class Main_Frm
         Me.Processor_Lbl.TabIndex = 3
         Me.Processor_Lbl.Text = "0"
         '
-        'OSplateform_Btn
+        'OSplateform_Lbl
         '
-        Me.OSplateform_Btn.AutoSize = True
-        Me.OSplateform_Btn.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OSplateform_Btn.ForeColor = System.Drawing.Color.DimGray
-        Me.OSplateform_Btn.Location = New System.Drawing.Point(72, 36)
-        Me.OSplateform_Btn.Name = "OSplateform_Btn"
-        Me.OSplateform_Btn.Size = New System.Drawing.Size(14, 13)
-        Me.OSplateform_Btn.TabIndex = 2
-        Me.OSplateform_Btn.Text = "0"
+        Me.OSplateform_Lbl.AutoSize = True
+        Me.OSplateform_Lbl.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.OSplateform_Lbl.ForeColor = System.Drawing.Color.DimGray
+        Me.OSplateform_Lbl.Location = New System.Drawing.Point(72, 36)
+        Me.OSplateform_Lbl.Name = "OSplateform_Lbl"
+        Me.OSplateform_Lbl.Size = New System.Drawing.Size(14, 13)
+        Me.OSplateform_Lbl.TabIndex = 2
+        Me.OSplateform_Lbl.Text = "0"
         '
         'OSversion_Lbl
         '

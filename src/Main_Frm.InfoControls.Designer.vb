@@ -3,7 +3,7 @@ Partial Class Main_Frm
 
     Friend WithEvents PictureBox3 As PictureBox
     Friend WithEvents OSversion_Lbl As Label
-    Friend WithEvents OSplateform_Btn As Label
+    Friend WithEvents OSplateform_Lbl As Label
     Friend WithEvents Processor_Lbl As Label
     Friend WithEvents Ram_Lbl As Label
     Friend WithEvents Processortype_Lbl As Label

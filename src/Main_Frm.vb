@@ -112,7 +112,7 @@ Partial Public Class Main_Frm
                 ' " RAM" is appended to the formatted size, whose decimal separator is the culture's.
                 Ram_Lbl.Text = Ram_Lbl.Text & " RAM"
 
-                OSplateform_Btn.Text = Convert.ToString(os("Caption"))
+                OSplateform_Lbl.Text = Convert.ToString(os("Caption"))
             Next
 
             OSversion_Lbl.Text = Convert.ToString(Environment.OSVersion)

@@ -20,7 +20,7 @@ Public Class StartTests
             Assert.Equal("Total items deleted > 12", form.NbreCtnsupress_Lbl.Text)
 
             Assert.Matches("^[0-9.]+ Go RAM$", form.Ram_Lbl.Text)
-            Assert.Equal(File.ReadLines("/etc/os-release").First(Function(line) line.StartsWith("PRETTY_NAME=")).Substring(12).Trim(""""c), form.OSplateform_Btn.Text)
+            Assert.Equal(File.ReadLines("/etc/os-release").First(Function(line) line.StartsWith("PRETTY_NAME=")).Substring(12).Trim(""""c), form.OSplateform_Lbl.Text)
             Assert.Equal(Environment.OSVersion.ToString, form.OSversion_Lbl.Text)
             Assert.Equal("64 bits", form.Processor_Lbl.Text)
             Assert.Equal(FormDriver.ProcessorName, form.Processortype_Lbl.Text)
