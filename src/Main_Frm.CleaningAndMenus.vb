@@ -57,7 +57,7 @@ Partial Public Class Main_Frm
                 VerifyTimerStart = "1"
             End If
             Select Case Step_Clean
-                Case "0" ''Temp
+                Case 0 ''Temp
                     If CheckBox1.Checked = True And SizeCheck1 = 1 Then
                         Dir_Maintenance = Environment.GetEnvironmentVariable("temp")
                     Else
@@ -67,7 +67,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "1" ''Recent
+                Case 1 ''Recent
                     If CheckBox2.Checked = True And SizeCheck2 = 1 Then
                         Dir_Maintenance = Environment.GetEnvironmentVariable("AppData") + "\Microsoft\Windows\Recent"
                     Else
@@ -75,7 +75,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "2" ''Windows Temp
+                Case 2 ''Windows Temp
                     If CheckBox3.Checked = True And SizeCheck3 = 1 Then
                         Dir_Maintenance = Environment.GetFolderPath(Environment.SpecialFolder.Windows) + "\Temp"
                     Else
@@ -83,7 +83,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "3" ''Windows Prefetch
+                Case 3 ''Windows Prefetch
                     If CheckBox4.Checked = True And SizeCheck4 = 1 Then
                         Dir_Maintenance = Environment.GetFolderPath(Environment.SpecialFolder.Windows) + "\Prefetch"
                     Else
@@ -91,7 +91,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "4" ''Chrome Cache
+                Case 4 ''Chrome Cache
                     ' This step, like the other per-profile browser steps, does not test a
                     ' SizeCheck flag.
                     If CheckBox5.Checked = True Then
@@ -119,7 +119,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "5" ''IE Cache
+                Case 5 ''IE Cache
                     If CheckBox6.Checked = True And SizeCheck6 = 1 Then
                         Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Windows\INetCache\IE"
                     Else
@@ -127,7 +127,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "6" ''Edge Cache
+                Case 6 ''Edge Cache
                     If CheckBox7.Checked = True And SizeCheck7 = 1 Then
                         Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\MicrosoftEdge\Cache"
                     Else
@@ -135,7 +135,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "7" ''Firefox Cache
+                Case 7 ''Firefox Cache
                     If CheckBox8.Checked = True And SizeCheck8 = 1 Then
                         ' The whole Profiles folder is emptied, covering every Firefox profile at
                         ' once.
@@ -146,11 +146,11 @@ Partial Public Class Main_Frm
                         Exit Sub
                     End If
                 ' Step 8 has no target and is always skipped.
-                Case "8"
+                Case 8
                     Step_Clean += 1
                     Start_Clean()
                     Exit Sub
-                Case "9" ''Chrome Code
+                Case 9 ''Chrome Code
                     If CheckBox9.Checked = True Then
                         If ProfilCountChrome > 0 Then
                             For j As Integer = 1 To 10
@@ -166,7 +166,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "10" ''Edge Code
+                Case 10 ''Edge Code
                     If CheckBox10.Checked = True Then
                         If ProfilCountEdge > 0 Then
                             For j As Integer = 1 To 10
@@ -182,7 +182,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "11" ''Edge Cache
+                Case 11 ''Edge Cache
                     If CheckBox11.Checked = True Then
                         If ProfilCountEdge > 0 Then
                             For j As Integer = 1 To 10
@@ -198,7 +198,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "12" ''Windows History
+                Case 12 ''Windows History
                     If CheckBox12.Checked = True And SizeCheck9 = 1 Then
                         Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Windows\History"
                     Else
@@ -206,7 +206,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "13" ''Windows WebCache
+                Case 13 ''Windows WebCache
                     If CheckBox13.Checked = True And SizeCheck10 = 1 Then
                         Dir_Maintenance = Environment.GetEnvironmentVariable("LOCALAPPDATA") + "\Microsoft\Windows\WebCache"
                     Else
@@ -214,7 +214,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "14" ''Chrome IndexedDB  
+                Case 14 ''Chrome IndexedDB  
                     If CheckBox14.Checked = True Then
                         If ProfilCountChrome > 0 Then
                             For j As Integer = 1 To 10
@@ -230,7 +230,7 @@ Partial Public Class Main_Frm
                         Start_Clean()
                         Exit Sub
                     End If
-                Case "15" ''Edge IndexedDB
+                Case 15 ''Edge IndexedDB
                     If CheckBox15.Checked = True Then
                         If ProfilCountEdge > 0 Then
                             For j As Integer = 1 To 10

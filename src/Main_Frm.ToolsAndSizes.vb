@@ -174,50 +174,50 @@ Partial Public Class Main_Frm
             ' upper bound is fixed at 14 when the loop starts.
             For i As Integer = CntIncre To 14
                 Select Case CntIncre
-                    Case "0"
+                    Case 0
                         'Temporaire
                         TempPath = Environment.GetEnvironmentVariable("temp")
-                    Case "1"
+                    Case 1
                         'Les récents Windows
                         TempPath = Environment.GetEnvironmentVariable("AppData") & "\Microsoft\Windows\Recent"
-                    Case "2"
+                    Case 2
 
                         'Temporaire Windows
                         TempPath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Windows) & "\Temp"
-                    Case "3"
+                    Case 3
                         'Prefetch
                         TempPath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Windows) & "\Prefetch"
-                    Case "4"
+                    Case 4
                         'Cache google
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\Cache"
-                    Case "5"
+                    Case 5
                         'Cache IE
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\INetCache\IE"
-                    Case "6"
+                    Case 6
                         'Cache Edge
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Packages\Microsoft.MicrosoftEdge_8wekyb3d8bbwe\AC\MicrosoftEdge\Cache"
-                    Case "7"
+                    Case 7
                         'Cache Firefox
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Mozilla\Firefox\Profiles"
-                    Case "8"
+                    Case 8
                         'CodeCache Chrome
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\Code Cache"
-                    Case "9"
+                    Case 9
                         'CodeCache MicrosoftEdge
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\Code Cache"
-                    Case "10"
+                    Case 10
                         'Cache MicrosoftEdge
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\Cache"
-                    Case "11"
+                    Case 11
                         'Historique IE
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\History"
-                    Case "12"
+                    Case 12
                         'Windows cache
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Windows\WebCache"
-                    Case "13"
+                    Case 13
                         'Windows Index Chrome
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Google\Chrome\User Data\Default\IndexedDB"
-                    Case "14"
+                    Case 14
                         'Windows Index MicrosoftEdge
                         TempPath = System.Environment.GetEnvironmentVariable("LOCALAPPDATA") & "\Microsoft\Edge\User Data\Default\IndexedDB"
                 End Select
@@ -228,7 +228,7 @@ Partial Public Class Main_Frm
                 ' Indexes 0 to 10 fill labels 1 to 11. Index 11 goes to label 14, 12 to 15, 13 to
                 ' 12, and 14 to 13, so keep this mapping when adding folders.
                 Select Case CntIncre
-                    Case "0"
+                    Case 0
                         ' VerifySizeval = 0 writes the main label; any other value writes the
                         ' matching Alt label.
                         If VerifySizeval = 0 Then
@@ -236,85 +236,85 @@ Partial Public Class Main_Frm
                         Else
                             SizeLabel1Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "1"
+                    Case 1
                         If VerifySizeval = 0 Then
                             SizeLabel2.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel2Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "2"
+                    Case 2
                         If VerifySizeval = 0 Then
                             SizeLabel3.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel3Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "3"
+                    Case 3
                         If VerifySizeval = 0 Then
                             SizeLabel4.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel4Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "4"
+                    Case 4
                         If VerifySizeval = 0 Then
                             SizeLabel5.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel5Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "5"
+                    Case 5
                         If VerifySizeval = 0 Then
                             SizeLabel6.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel6Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "6"
+                    Case 6
                         If VerifySizeval = 0 Then
                             SizeLabel7.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel7Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "7"
+                    Case 7
                         If VerifySizeval = 0 Then
                             SizeLabel8.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel8Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "8"
+                    Case 8
                         If VerifySizeval = 0 Then
                             SizeLabel9.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel9Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "9"
+                    Case 9
                         If VerifySizeval = 0 Then
                             SizeLabel10.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel10Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "10"
+                    Case 10
                         If VerifySizeval = 0 Then
                             SizeLabel11.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel11Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "11"
+                    Case 11
                         If VerifySizeval = 0 Then
                             SizeLabel14.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel14Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "12"
+                    Case 12
                         If VerifySizeval = 0 Then
                             SizeLabel15.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel15Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "13"
+                    Case 13
                         If VerifySizeval = 0 Then
                             SizeLabel12.Text = GetSizeName(folderSize)
                         Else
                             SizeLabel12Alt.Text = GetSizeName(folderSize)
                         End If
-                    Case "14"
+                    Case 14
                         If VerifySizeval = 0 Then
                             SizeLabel13.Text = GetSizeName(folderSize)
                         Else
