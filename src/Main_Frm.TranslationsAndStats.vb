@@ -56,7 +56,7 @@ Partial Public Class Main_Frm
 
                     ' Element names are matched case-sensitively and must equal these strings
                     ' exactly.
-                    Select Case reader.Name.ToString()
+                    Select Case reader.Name
                         Case "Trad_Trad_Txt_1"
                             Trad_Txt_1 = reader.ReadString()
                         Case "Trad_Trad_Txt_3"
